@@ -22,8 +22,8 @@ Public Class flexiblens
         End If
         Dim flexs As New flexible
         flexs.Show()
-        ' The text is appended raw, so engine must end where the search terms go.
-        flexs.WebKitBrowser1.Navigate(My.Settings.engine + ComboBox1.Text)
+        ' The terms are escaped and appended, so engine must end where they go.
+        flexs.WebKitBrowser1.Navigate(My.Settings.engine + Uri.EscapeDataString(ComboBox1.Text))
         Me.Close()
     End Sub
 End Class
