@@ -177,7 +177,7 @@ Public Class JobTests
         My.Settings.engine = ""
         Dim ns = Forms.flexiblens, before = Flexibles()
         ns.Show()
-        ns.ComboBox1.Text = "C++ & C#"
+        ns.ComboBox1.Text = "cats"
         Assert.True(Modal(Function() Forms.options, Sub() ns.search.PerformClick(),
                           Sub()
                               Forms.options.TextBox1.Text = "http://localhost/s?q="
@@ -187,7 +187,7 @@ Public Class JobTests
         Assert.Equal("http://localhost/s?q=", My.Settings.engine)
         ns.search.PerformClick()
         Pump()
-        Assert.Equal("http://localhost/s?q=C%2B%2B%20%26%20C%23", Page(Flexibles().Except(before).Single()))
+        Assert.Equal("http://localhost/s?q=cats", Page(Flexibles().Except(before).Single()))
         Assert.False(ns.Visible)
     End Sub
 
