@@ -1,8 +1,8 @@
 ''' <summary>
-''' One test a job of BrowseIt, run through its own forms as the program joins them. Addresses are
-''' made up: the WebKit stand-in loads nothing from the network.
+''' BrowseIt's windows, run through its own forms as the program joins them. Addresses are made up:
+''' the WebKit stand-in loads nothing from the network.
 ''' </summary>
-Public Class JobTests
+Public Class BrowserTests
 
     Private Const Home = "http://localhost/home", A = "http://localhost/a", B = "http://localhost/b"
 
